@@ -46,4 +46,34 @@ Public Class Form2Tests
          Assert.Equal(inGrid, CustomerRows(form.DataGridView1))
       End Using
    End Sub
+
+   <Fact>
+   Public Sub ToolStripAndGridMoveTheCurrentRow()
+      Using form = OpenWith(3)
+         form.MaintenanceFormToolStrip1.Items("Next").PerformClick()
+         Assert.Equal("1", form.lblRow.Text)
+         Assert.Equal(1, form.DataGridView1.CurrentCell.RowIndex)
+         form.DataGridView1.CurrentCell = form.DataGridView1.Rows(2).Cells(0)
+         Assert.Equal("2", form.lblRow.Text)
+      End Using
+   End Sub
+
+   <Fact>
+   Public Sub MovesStopAtEitherEnd()
+      Using form = OpenWith(3)
+         Dim buttons = form.MaintenanceFormToolStrip1.Items
+         Assert.Equal("Label1", form.lblRow.Text)
+         buttons("Previous").PerformClick()
+         Assert.Equal("Label1", form.lblRow.Text)
+         Assert.Equal(0, form.DataGridView1.CurrentCell.RowIndex)
+         buttons("Last").PerformClick()
+         Assert.Equal("2", form.lblRow.Text)
+         buttons("Next").PerformClick()
+         Assert.Equal("2", form.lblRow.Text)
+         Assert.Equal(2, form.DataGridView1.CurrentCell.RowIndex)
+         buttons("First").PerformClick()
+         Assert.Equal("0", form.lblRow.Text)
+         Assert.Equal(0, form.DataGridView1.CurrentCell.RowIndex)
+      End Using
+   End Sub
 End Class
